@@ -1,0 +1,64 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents wb2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents obrabotka As System.Windows.Forms.TextBox
+    Friend WithEvents ListBox11 As System.Windows.Forms.ListBox
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents СоздатьПроектToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ПроектToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents БазуКаталоговВTxtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ПроектToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents БазуКаталоговToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents УправлениеТекстамиToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents НастройкиToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Keywordlist1 As System.Windows.Forms.ListBox
+    Friend WithEvents Black As System.Windows.Forms.ListBox
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents УспешноToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents БезуспешноToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents a4 As System.Windows.Forms.ListBox
+    Friend WithEvents a3 As System.Windows.Forms.ListBox
+    Friend WithEvents a2 As System.Windows.Forms.ListBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents telephoni As System.Windows.Forms.ListBox
+    Friend WithEvents compani As System.Windows.Forms.ListBox
+    Friend WithEvents linki As System.Windows.Forms.ListBox
+    Friend WithEvents namei As System.Windows.Forms.ListBox
+    Friend WithEvents keywordi As System.Windows.Forms.ListBox
+    Friend WithEvents poln_op As System.Windows.Forms.ListBox
+    Friend WithEvents kr_op As System.Windows.Forms.ListBox
+    Friend WithEvents emaili As System.Windows.Forms.ListBox
+    Friend WithEvents zagolovki As System.Windows.Forms.ListBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Text10 As System.Windows.Forms.TextBox
+    Friend WithEvents ListBox12 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox13 As System.Windows.Forms.ListBox
+    Friend WithEvents TabControl3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents ВсюToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents УспешныеToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents НеДобавленныеToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ЧёрныйСписокToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents КаталогиToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents УдалитьToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ВЧёрныйСписокToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ФильтроватьПоЧёрномуСпискуToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+
+End Class
