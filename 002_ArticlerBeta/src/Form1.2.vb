@@ -173,8 +173,9 @@ Partial Public Class Form1
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim r
         ' A catalog must be selected, because RemoveAt(-1) throws. Here there is no error handler,
-        ' so removing the last item throws when r is reselected. Unlike the keyword path, this
-        ' does not add the site to Black, though it refreshes the blacklist count.
+        ' so removing the last item throws when r is reselected. As in the keyword path, the site
+        ' goes into Black before it is removed, and the blacklist count is refreshed.
+        Black.Items.Add(CatList.Text)
         r = CatList.SelectedIndex
         CatList.Items.RemoveAt(CatList.SelectedIndex)
         CatList.SelectedIndex = r

@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Friend WithEvents a1 As System.Windows.Forms.ListBox
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
         ' On an empty list, setting index 0 raises an error that Resume Next swallows. The loop
         ' then runs zero times and an empty file is still written.

@@ -17,9 +17,9 @@ Partial Public Class Form1
         ReplaceAll(Form3.krop.Text, ",", "`")
         ReplaceAll(Form3.pop.Text, ",", "`")
         ReplaceAll(Form3.keywords.Text, ",", "`")
-        ' Runs before Form2's lists are read, so the lists written are those left after this
-        ' handler.
-        ToolStripButton2_Click(sender, e)
+        ' Form3's handler rebuilds Form2's lists from the nine boxes before they are read, so the
+        ' lists written are what the boxes hold.
+        Form3.ToolStripButton2_Click(sender, e)
         On Error Resume Next
         Dim prj As Integer
         Dim j As Integer

@@ -152,7 +152,7 @@ Partial Public Class Form1
 
             On Error Resume Next
             Form2.ListBox4.SelectedIndex = I11
-            If ListBox4.Text = "" Then
+            If Form2.ListBox4.Text = "" Then
                 Form2.ListBox4.SelectedIndex = 0
                 GoTo 1
             End If
