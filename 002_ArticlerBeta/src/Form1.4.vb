@@ -274,6 +274,8 @@ Partial Public Class Form1
             For j = 0 To Black.Items.Count - 1
                 If CatList.Text = Black.Text Then
                     Button7_Click(sender, e)
+                    ' The removal selected the next catalog; step back so it is compared too.
+                    CatList.SelectedIndex = CatList.SelectedIndex - 1
                     Exit For
                 End If
                 ' From here on, stepping past the last blacklist item is ignored, and the
