@@ -11,8 +11,9 @@ Module Ui
         End Get
     End Property
 
-    Sub Run(ByVal body As Action)
-        Environment.SetEnvironmentVariable("MONO_BROWSER_ENGINE", "webkit")
+    ''' <summary>pages: the window's browsers get the web engine, as in the README's start command.</summary>
+    Sub Run(ByVal body As Action, Optional ByVal pages As Boolean = False)
+        Environment.SetEnvironmentVariable("MONO_BROWSER_ENGINE", If(pages, "webkit", Nothing))
         Dim failure As Exception = Nothing
         Dim t As New Threading.Thread(Sub()
                                           Try

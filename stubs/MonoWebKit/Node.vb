@@ -85,6 +85,12 @@ Namespace Mono.WebKit
             End Get
         End Property
 
+        Public ReadOnly Property Url As String
+            Get
+                Return engine.Url
+            End Get
+        End Property
+
         ''' <summary>The only script the control runs is a form's submit().</summary>
         Public Function InvokeScript(ByVal script As String) As String
             If target IsNot Nothing Then target.Submit()

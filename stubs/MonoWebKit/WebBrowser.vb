@@ -73,8 +73,8 @@ Namespace Mono.WebKit
     Friend Class Engine
         Friend Self As Object
         Private host As System.Windows.Forms.Control
-        Private owner As System.Windows.Forms.WebBrowser
         Private doc As Object
+        Private loads As Integer
         Friend Url As String = "about:blank"
         Friend Html As String = ""
 
@@ -87,13 +87,17 @@ Namespace Mono.WebKit
 
         Public Function Load(ByVal handle As IntPtr, ByVal width As Integer, ByVal height As Integer) As Boolean
             host = System.Windows.Forms.Control.FromHandle(handle)
-            Dim c As System.Windows.Forms.Control = host
-            Do Until c Is Nothing OrElse TypeOf c Is System.Windows.Forms.WebBrowser
-                c = c.Parent
-            Loop
-            owner = c
+            ' The control's DocumentTitle comes from the document that it makes when its Document is
+            ' read after a load. Load runs in the control's constructor, so this handler comes
+            ' before the program's and makes that document first.
+            Dim owner As System.Windows.Forms.WebBrowser = TryCast(host, System.Windows.Forms.WebBrowser)
+            If owner IsNot Nothing Then AddHandler owner.DocumentCompleted, AddressOf MakeDocument
             Return True
         End Function
+
+        Private Sub MakeDocument(ByVal sender As Object, ByVal e As EventArgs)
+            Dim made As Object = DirectCast(sender, System.Windows.Forms.WebBrowser).Document
+        End Sub
 
         Public ReadOnly Property Document As Object
             Get
@@ -112,15 +116,18 @@ Namespace Mono.WebKit
         End Sub
 
         ''' <summary>Fetches the page (posting the data, if any) on another thread and shows it on
-        ''' the UI thread. A page that cannot be fetched becomes a page that says so.</summary>
+        ''' the UI thread, unless a later navigation has begun. A page that cannot be fetched becomes
+        ''' a page that says so.</summary>
         Friend Sub Fetch(ByVal url As String, ByVal post As String)
             If host Is Nothing Then Exit Sub
-            Dim t As New System.Threading.Thread(Sub() Download(url, post))
+            loads += 1
+            Dim load As Integer = loads
+            Dim t As New System.Threading.Thread(Sub() Download(url, post, load))
             t.IsBackground = True
             t.Start()
         End Sub
 
-        Private Sub Download(ByVal url As String, ByVal post As String)
+        Private Sub Download(ByVal url As String, ByVal post As String, ByVal load As Integer)
             Dim target As String = "about:blank"
             Dim text As String
             Try
@@ -129,7 +136,9 @@ Namespace Mono.WebKit
                 target = u.AbsoluteUri
                 Using wc As New WebClient()
                     wc.Encoding = System.Text.Encoding.UTF8
-                    If post Is Nothing Then
+                    If u.IsFile Then
+                        text = IO.File.ReadAllText(u.LocalPath)
+                    ElseIf post Is Nothing Then
                         text = wc.DownloadString(u)
                     Else
                         wc.Headers(HttpRequestHeader.ContentType) = "application/x-www-form-urlencoded"
@@ -140,7 +149,7 @@ Namespace Mono.WebKit
                 text = "<html><head><title>Page not loaded</title></head><body>Could not load " &
                     WebUtility.HtmlEncode(url) & ": " & WebUtility.HtmlEncode(ex.Message) & "</body></html>"
             End Try
-            host.BeginInvoke(New Action(Sub() Show(target, text)))
+            host.BeginInvoke(New Action(Sub() If load = loads Then Show(target, text)))
         End Sub
 
         Private Sub Show(ByVal url As String, ByVal text As String)
@@ -150,9 +159,6 @@ Namespace Mono.WebKit
             RaiseEvent LoadStarted(Me, New LoadStartedEventArgs(url, ""))
             RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(url))
             RaiseEvent ProgressChanged(Me, New ProgressChangedEventArgs(1, 1))
-            ' The control takes DocumentTitle from the document it wraps, so it is made here,
-            ' before LoadFinished raises DocumentCompleted.
-            If owner IsNot Nothing Then Dim made As Object = owner.Document
             RaiseEvent LoadFinished(Me, New LoadFinishedEventArgs(url))
         End Sub
     End Class
