@@ -7,8 +7,11 @@ Partial Public Class Form1
     ''' then closes itself.
     ''' </summary>
     Private Sub reload_text()
+        Dim typing As Control = ActiveControl
         html.Text = Text5.Text
         frmHtmlToBB.Show()
+        ' frmHtmlToBB takes the focus while it converts, and closing it does not give it back.
+        If typing IsNot Nothing Then typing.Focus()
     End Sub
 
     ''' <summary>

@@ -315,11 +315,14 @@ Public Class Form1Tests
     Sub TypingInAFieldRefreshesHtmlAndBB()
         Run(Sub()
                 Dim f = Forms.Form1
+                f.Show()
+                f.Text5.Focus()
                 f.Text5.Text = "<b>x</b>"
                 GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                     Invoke(f.Text5, {New KeyPressEventArgs("x"c)})
                 Assert.Equal("<b>x</b>", f.html.Text)
                 Assert.Equal("[b]x[/b]", f.bb.Text)
+                Assert.True(f.Text5.Focused)
             End Sub)
     End Sub
 

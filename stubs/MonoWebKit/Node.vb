@@ -152,12 +152,6 @@ Namespace Mono.WebKit
             End Set
         End Property
 
-        Public ReadOnly Property TagName As String
-            Get
-                Return UCase(tag)
-            End Get
-        End Property
-
         Public ReadOnly Property Owner As Object
             Get
                 Return New Node(engine, Nothing, 0, Me).Wrapped

@@ -83,8 +83,6 @@ Namespace Mono.WebKit
         Public Event ProgressChanged As ProgressChangedEventHandler
         Public Event LoadFinished As LoadFinishedEventHandler
 
-        Public ReadOnly Property Initialized As Boolean = True
-
         Public Function Load(ByVal handle As IntPtr, ByVal width As Integer, ByVal height As Integer) As Boolean
             host = System.Windows.Forms.Control.FromHandle(handle)
             ' The control's DocumentTitle comes from the document that it makes when its Document is
@@ -119,7 +117,6 @@ Namespace Mono.WebKit
         ''' the UI thread, unless a later navigation has begun. A page that cannot be fetched becomes
         ''' a page that says so.</summary>
         Friend Sub Fetch(ByVal url As String, ByVal post As String)
-            If host Is Nothing Then Exit Sub
             loads += 1
             Dim load As Integer = loads
             Dim t As New System.Threading.Thread(Sub() Download(url, post, load))
