@@ -28,23 +28,26 @@ Module Ui
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>Closes the next modal window (a file dialog or a message box) once it opens.</summary>
+    ''' <summary>Closes the next modal window (a file dialog or a message box) once it shows; a close
+    ''' that comes before its loop runs is lost, so it is repeated until the window is gone.</summary>
     Sub Answer()
         Dim t As New Timer With {.Interval = 100}
+        Dim closed As Boolean = False
         AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If f.Modal Then
-                                       t.Stop()
-                                       f.Close()
-                                       Exit For
-                                   End If
-                               Next
+                               Dim modal = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                               If modal IsNot Nothing Then
+                                   modal.Close()
+                                   closed = True
+                               ElseIf closed Then
+                                   t.Stop()
+                               End If
                            End Sub
         t.Start()
     End Sub
 
     ''' <summary>Clicks a menu item or button whose handler opens a file dialog on the given file.</summary>
     Sub ClickWithFile(ByVal item As ToolStripItem, ByVal dialog As FileDialog, ByVal file As String)
+        dialog.InitialDirectory = Folder
         dialog.FileName = file
         Answer()
         item.PerformClick()
@@ -60,8 +63,13 @@ Module Ui
         Assert.True(done())
     End Sub
 
+    ''' <summary>The tests' files, in a folder of their own: a file dialog closed while it is still
+    ''' listing a large folder (such as /tmp) can hang.</summary>
+    ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "articler-tests-" & Process.GetCurrentProcess().Id)).FullName
+
     Function TempFile(Optional ByVal text As String = Nothing) As String
-        Dim f As String = Path.GetTempFileName()
+        Dim f As String = Path.Combine(Folder, Guid.NewGuid().ToString("N") & ".txt")
+        IO.File.WriteAllText(f, "")
         If text IsNot Nothing Then File.WriteAllText(f, text)
         Return f
     End Function
