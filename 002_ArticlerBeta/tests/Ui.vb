@@ -28,8 +28,8 @@ Module Ui
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>Closes the next modal window (a file dialog or a message box) once it shows; a close
-    ''' that comes before its loop runs is lost, so it is repeated until the window is gone.</summary>
+    ''' <summary>Closes the next modal window (a file dialog or a message box) once it shows, and
+    ''' again on each tick until it is gone.</summary>
     Sub Answer()
         Dim t As New Timer With {.Interval = 100}
         Dim closed As Boolean = False
@@ -69,8 +69,7 @@ Module Ui
 
     Function TempFile(Optional ByVal text As String = Nothing) As String
         Dim f As String = Path.Combine(Folder, Guid.NewGuid().ToString("N") & ".txt")
-        IO.File.WriteAllText(f, "")
-        If text IsNot Nothing Then File.WriteAllText(f, text)
+        File.WriteAllText(f, If(text, ""))
         Return f
     End Function
 
