@@ -99,9 +99,7 @@ Namespace Mono.WebKit
 
         ''' <summary>Sends the form's fields to its action, by GET or POST, and loads the answer.</summary>
         Private Sub Submit()
-            Dim start, finish As Integer
-            Inner(start, finish)
-            Dim html As String = engine.Html.Substring(start, finish - start)
+            Dim html As String = InnerHTML
             Dim fields As New List(Of String)
             For Each m As Match In Tags(html, "input|textarea")
                 Dim attrs As String = m.Groups(2).Value

@@ -131,17 +131,19 @@ Namespace Mono.WebKit
                 Dim u As Uri = Nothing
                 If Not Uri.TryCreate(url, UriKind.Absolute, u) Then u = New Uri("http://" & url)
                 target = u.AbsoluteUri
-                Using wc As New WebClient()
-                    wc.Encoding = System.Text.Encoding.UTF8
-                    If u.IsFile Then
-                        text = IO.File.ReadAllText(u.LocalPath)
-                    ElseIf post Is Nothing Then
-                        text = wc.DownloadString(u)
-                    Else
-                        wc.Headers(HttpRequestHeader.ContentType) = "application/x-www-form-urlencoded"
-                        text = wc.UploadString(u, post)
-                    End If
-                End Using
+                If u.IsFile Then
+                    text = IO.File.ReadAllText(u.LocalPath)
+                Else
+                    Using wc As New WebClient()
+                        wc.Encoding = System.Text.Encoding.UTF8
+                        If post Is Nothing Then
+                            text = wc.DownloadString(u)
+                        Else
+                            wc.Headers(HttpRequestHeader.ContentType) = "application/x-www-form-urlencoded"
+                            text = wc.UploadString(u, post)
+                        End If
+                    End Using
+                End If
             Catch ex As System.Exception
                 text = "<html><head><title>Page not loaded</title></head><body>Could not load " &
                     WebUtility.HtmlEncode(url) & ": " & WebUtility.HtmlEncode(ex.Message) & "</body></html>"
