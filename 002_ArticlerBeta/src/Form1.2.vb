@@ -172,12 +172,14 @@ Partial Public Class Form1
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim r
-        ' A catalog must be selected, because RemoveAt(-1) throws. Here there is no error handler,
-        ' so removing the last item throws when r is reselected. As in the keyword path, the site
-        ' goes into Black before it is removed, and the blacklist count is refreshed.
-        Black.Items.Add(CatList.Text)
+        ' With no catalog selected there is nothing to blacklist. As in the keyword path, the site
+        ' goes into Black before it is removed, reselecting r after the last item fails and is
+        ' skipped, and the blacklist count is refreshed.
         r = CatList.SelectedIndex
+        If r = -1 Then Exit Sub
+        Black.Items.Add(CatList.Text)
         CatList.Items.RemoveAt(CatList.SelectedIndex)
+        On Error Resume Next
         CatList.SelectedIndex = r
         TabPage8.Text = "Чёрный список [" & Black.Items.Count & "]"
     End Sub
@@ -188,7 +190,9 @@ Partial Public Class Form1
 
         Dim r
         ' Removes the current catalog and moves to the next without recording it anywhere or
-        ' updating any tab counter.
+        ' updating any tab counter. After the last catalog, and with none selected, the failing
+        ' call is skipped.
+        On Error Resume Next
         r = CatList.SelectedIndex
         CatList.Items.RemoveAt(CatList.SelectedIndex)
         CatList.SelectedIndex = r
@@ -317,8 +321,10 @@ Partial Public Class Form1
     Private Sub CatList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CatList.SelectedIndexChanged
 
         ' Every selection change navigates, including changes made in code, so anything that sets
-        ' CatList.SelectedIndex also loads a page.
+        ' CatList.SelectedIndex also loads a page, and sets Назад and Далее as Далее does.
         wb.Navigate(CatList.Text)
+        Me.ToolStripButton3.Enabled = CatList.SelectedIndex > 0
+        Me.ToolStripButton4.Enabled = CatList.SelectedIndex < CatList.Items.Count - 1
         On Error Resume Next
         ' The combo is filled in the same order as CatList at load, but removals from CatList are
         ' not mirrored in it. Indices can therefore drift, and Resume Next covers an index the
@@ -394,11 +400,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub БазуКаталоговВTxtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles БазуКаталоговВTxtToolStripMenuItem.Click
-        ' Both lists are cleared before the dialog, so cancelling it still leaves them empty. The
-        ' empty FileName makes FileOpen fail, and On Error GoTo 1 jumps past the counter update.
+        ' Both lists are cleared before the dialog, so cancelling it still leaves them empty. A
+        ' cancel empties FileName, which makes FileOpen fail, and On Error GoTo 1 jumps past the
+        ' counter update.
         CatList.Items.Clear()
         ToolStripComboBox1.Items.Clear()
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim catfile As Integer
         catfile = FreeFile()
         On Error GoTo 1
@@ -432,15 +439,16 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
         ' CatList.Text is read before ToolStripButton4_Click runs, so the entry recorded is the
-        ' catalog that was on screen whatever that handler changes.
+        ' catalog that was on screen whatever that handler changes. On the last catalog Далее is
+        ' disabled, and the handler is not called, as a click on it would do nothing.
         ListBox12.Items.Add(CatList.Text)
-        ToolStripButton4_Click(sender, e)
+        If ToolStripButton4.Enabled Then ToolStripButton4_Click(sender, e)
         TabPage5.Text = "Успешно [" & ListBox12.Items.Count & "]"
     End Sub
 
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         ListBox13.Items.Add(CatList.Text)
-        ToolStripButton4_Click(sender, e)
+        If ToolStripButton4.Enabled Then ToolStripButton4_Click(sender, e)
         TabPage6.Text = "Не добавлено [" & ListBox13.Items.Count & "]"
     End Sub
 End Class

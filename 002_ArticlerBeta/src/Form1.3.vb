@@ -73,7 +73,7 @@ Partial Public Class Form1
         linki.Items.Clear()
         compani.Items.Clear()
         telephoni.Items.Clear()
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim d As Integer
         d = FreeFile()
         ' Any read error, such as a malformed or truncated file, jumps to label 1. The lists
@@ -127,6 +127,15 @@ Partial Public Class Form1
 
         If txt = "{statey" Then
         Me.Text = "Управление текстами - [" & OpenFileDialog1.FileName & "]"
+            Form2.ListBox1.Items.Clear()
+            Form2.ListBox2.Items.Clear()
+            Form2.ListBox3.Items.Clear()
+            Form2.ListBox4.Items.Clear()
+            Form2.ListBox5.Items.Clear()
+            Form2.ListBox6.Items.Clear()
+            Form2.ListBox7.Items.Clear()
+            Form2.ListBox8.Items.Clear()
+            Form2.ListBox9.Items.Clear()
             Do Until EOF(d)
                 Input(d, txt)
                 If txt = "{zagolovok" And txt <> "}" Then
@@ -135,8 +144,7 @@ Partial Public Class Form1
                     For i = 1 To i1
                         Input(d, vrem)
                         zagolovki.Items.Add(vrem)
-                        ' The Form2 lists are filled in parallel but never cleared here, so
-                        ' repeated loads add to them.
+                        ' The Form2 lists, cleared above, are filled in parallel.
                         Form2.ListBox1.Items.Add(vrem)
                     Next
                 End If

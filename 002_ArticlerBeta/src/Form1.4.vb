@@ -11,12 +11,16 @@ Partial Public Class Form1
             Exit Sub
         End If
         Form3.ToolStripStatusLabel4.Visible = True
-        ' Only the title, both descriptions and the keywords go through ReplaceAll with "," and
-        ' "`". E-mail, name, link, company and phone do not.
+        ' All nine boxes go through ReplaceAll with "," and "`", as in Form3's save.
         ReplaceAll(Form3.zag.Text, ",", "`")
         ReplaceAll(Form3.krop.Text, ",", "`")
         ReplaceAll(Form3.pop.Text, ",", "`")
         ReplaceAll(Form3.keywords.Text, ",", "`")
+        ReplaceAll(Form3.email.Text, ",", "`")
+        ReplaceAll(Form3.name.Text, ",", "`")
+        ReplaceAll(Form3.link.Text, ",", "`")
+        ReplaceAll(Form3.companys.Text, ",", "`")
+        ReplaceAll(Form3.telephone.Text, ",", "`")
         ' Form3's handler rebuilds Form2's lists from the nine boxes before they are read, so the
         ' lists written are what the boxes hold.
         Form3.ToolStripButton2_Click(sender, e)
@@ -34,8 +38,8 @@ Partial Public Class Form1
         Form2.ListBox7.SelectedIndex = 0
         Form2.ListBox8.SelectedIndex = 0
         Form2.ListBox9.SelectedIndex = 0
-        ' The dialog result is not checked. The write goes ahead with whatever FileName holds.
-        Form3.SaveFileDialog1.ShowDialog()
+        ' A cancel empties FileName, so FileOpen fails and nothing is written.
+        If Form3.SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Form3.SaveFileDialog1.FileName = ""
         prj = FreeFile()
         On Error GoTo 1
         ' Layout of the project file: an outer "{statey" block holding nine sections, each a
@@ -147,10 +151,10 @@ Partial Public Class Form1
 99:
     End Sub
     Private Sub БазуКаталоговToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles БазуКаталоговToolStripMenuItem.Click
-
+        ВсюToolStripMenuItem_Click(sender, e)
     End Sub
     Private Sub НастройкиToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles НастройкиToolStripMenuItem1.Click
-
+        TabControl1.SelectedTab = TabPage4
     End Sub
     Private Sub УправлениеТекстамиToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles УправлениеТекстамиToolStripMenuItem.Click
         Button6_Click(sender, e)
@@ -177,7 +181,7 @@ Partial Public Class Form1
         Dim i As Integer
         On Error Resume Next
         CatList.SelectedIndex = 0
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         prj = FreeFile()
         On Error GoTo 1
         FileOpen(prj, SaveFileDialog1.FileName, OpenMode.Output)
@@ -197,7 +201,7 @@ Partial Public Class Form1
         Dim i As Integer
         On Error Resume Next
         ListBox12.SelectedIndex = 0
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         prj = FreeFile()
         On Error GoTo 1
         FileOpen(prj, SaveFileDialog1.FileName, OpenMode.Output)
@@ -217,7 +221,7 @@ Partial Public Class Form1
         Dim i As Integer
         On Error Resume Next
         ListBox13.SelectedIndex = 0
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         prj = FreeFile()
         On Error GoTo 1
         FileOpen(prj, SaveFileDialog1.FileName, OpenMode.Output)
@@ -238,7 +242,7 @@ Partial Public Class Form1
         Dim i As Integer
         On Error Resume Next
         Black.SelectedIndex = 0
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         prj = FreeFile()
         On Error GoTo 1
         FileOpen(prj, SaveFileDialog1.FileName, OpenMode.Output)

@@ -4,14 +4,18 @@ Partial Public Class Form1
     ''' <summary>
     ''' Refreshes the two output boxes from the fields: html gets the full description as it
     ''' stands, and bb gets it as BBCode. frmHtmlToBB converts Text5 into bb when it loads and
-    ''' then closes itself.
+    ''' then closes itself. The fields' KeyPress handlers call this before the key reaches the
+    ''' field, so the refresh waits until the key has been handled.
     ''' </summary>
     Private Sub reload_text()
-        Dim typing As Control = ActiveControl
-        html.Text = Text5.Text
-        frmHtmlToBB.Show()
-        ' frmHtmlToBB takes the focus while it converts, and closing it does not give it back.
-        If typing IsNot Nothing Then typing.Focus()
+        BeginInvoke(New MethodInvoker(Sub()
+                                          Dim typing As Control = ActiveControl
+                                          html.Text = Text5.Text
+                                          frmHtmlToBB.Show()
+                                          ' frmHtmlToBB takes the focus while it converts, and
+                                          ' closing it does not give it back.
+                                          If typing IsNot Nothing Then typing.Focus()
+                                      End Sub))
     End Sub
 
     ''' <summary>
@@ -29,17 +33,21 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Заполнить: fills the open page's inputs and text areas from the article fields. The
+    ''' Заполнить: fills the open page's text inputs and text areas from the article fields. The
     ''' lower-cased name attribute picks the first field whose word it contains.
     ''' </summary>
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         If wb.Document Is Nothing Then Exit Sub
+        Dim kinds() As String = {"", "text", "email", "url", "tel", "search"}
         Dim words() As String = {"mail", "title", "key", "url", "link", "site", "company", "firm", "phone", "tel", "short", "desc", "text", "full", "name", "author"}
         Dim fields() As TextBox = {Text1, Text3, Text2, Text6, Text6, Text6, Text8, Text8, Text9, Text9, Text4, Text5, Text5, Text5, Text7, Text7}
         Dim i As Integer
         For Each tag As String In New String() {"input", "textarea"}
             For Each el As HtmlElement In wb.Document.GetElementsByTagName(tag)
                 Dim nm As String = LCase(el.GetAttribute("name"))
+                ' Only fields a user types into: hidden, checkbox, radio and button inputs keep
+                ' their values.
+                If Array.IndexOf(kinds, LCase(el.GetAttribute("type"))) = -1 Then nm = ""
                 For i = 0 To words.Length - 1
                     If nm <> "" And InStr(nm, words(i)) <> 0 Then
                         el.SetAttribute("value", fields(i).Text)

@@ -152,7 +152,7 @@ Partial Public Class Form1
 
             On Error Resume Next
             Form2.ListBox4.SelectedIndex = I11
-            If Form2.ListBox4.Text = "" Then
+            If Form2.ListBox4.Text = "" And Form2.ListBox4.Items.Count > 0 Then
                 Form2.ListBox4.SelectedIndex = 0
                 GoTo 1
             End If

@@ -159,11 +159,16 @@ Public Class Form3
             ToolStripStatusLabel4.Visible = True
 
             ' Commas become backticks so that a line read back with Input, which splits fields at
-            ' commas, stays whole. The full-description loader turns them back into commas.
+            ' commas, stays whole. The project loader turns them back into commas.
             ReplaceAll(zag.Text, ",", "`")
             ReplaceAll(krop.Text, ",", "`")
             ReplaceAll(pop.Text, ",", "`")
             ReplaceAll(keywords.Text, ",", "`")
+            ReplaceAll(email.Text, ",", "`")
+            ReplaceAll(name.Text, ",", "`")
+            ReplaceAll(link.Text, ",", "`")
+            ReplaceAll(companys.Text, ",", "`")
+            ReplaceAll(telephone.Text, ",", "`")
             ToolStripButton2_Click(sender, e)
             On Error Resume Next
             ' ListBox.Text returns the selected item, so each list must point at its first item
@@ -177,7 +182,7 @@ Public Class Form3
             Form2.ListBox7.SelectedIndex = 0
             Form2.ListBox8.SelectedIndex = 0
             Form2.ListBox9.SelectedIndex = 0
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
 
 
             Dim FF As Integer
@@ -308,7 +313,7 @@ Public Class Form3
     ''' </summary>
     Private Sub ЗаголовкиToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ЗаголовкиToolStripMenuItem.Click
         Dim temp As String
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim FF As Integer
 
         FF = FreeFile()
@@ -326,7 +331,7 @@ Public Class Form3
 
     Private Sub EmailыToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailыToolStripMenuItem.Click
         Dim temp As String
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim FF As Integer
 
         FF = FreeFile()
@@ -344,7 +349,7 @@ Public Class Form3
 
     Private Sub КраткиеОписанияToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles КраткиеОписанияToolStripMenuItem.Click
         Dim temp As String
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim FF As Integer
 
         FF = FreeFile()
@@ -361,7 +366,7 @@ Public Class Form3
 
     Private Sub ПолныеОписанияToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПолныеОписанияToolStripMenuItem.Click
         Dim temp As String
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim FF As Integer
 
         FF = FreeFile()
@@ -381,7 +386,7 @@ Public Class Form3
 
     Private Sub КлючевыеСловаToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles КлючевыеСловаToolStripMenuItem.Click
         Dim temp As String
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim FF As Integer
 
         FF = FreeFile()
@@ -398,7 +403,7 @@ Public Class Form3
 
     Private Sub ИменаToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ИменаToolStripMenuItem.Click
         Dim temp As String
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim FF As Integer
 
         FF = FreeFile()
@@ -415,7 +420,7 @@ Public Class Form3
 
     Private Sub СсылкиToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles СсылкиToolStripMenuItem.Click
         Dim temp As String
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim FF As Integer
 
         FF = FreeFile()

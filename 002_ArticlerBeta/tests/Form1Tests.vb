@@ -37,6 +37,7 @@ Public Class Form1Tests
     Sub OpenProjectOfEachKind()
         Run(Sub()
                 Dim f = Forms.Form1
+                f.Show()
                 ClickWithFile(f.ПроектToolStripMenuItem, f.OpenFileDialog1, TempFile("cat" & vbCrLf & "{" & vbCrLf & "http://c1/" & vbCrLf & "http://c2/" & vbCrLf & "}" & vbCrLf))
                 Assert.Equal("http://c1/|http://c2/", Items(f.CatList))
                 Assert.Equal("Список катологов [2]", f.TabPage7.Text)
@@ -58,6 +59,30 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub ProjectSavedAndOpenedAgainKeepsCommas()
+        Run(Sub()
+                Dim f = Forms.Form1
+                f.Show()
+                Forms.Form3.companys.Text = "Рога, Копыта"
+                Dim file = TempFile()
+                ClickWithFile(Forms.Form3.ToolStripButton3, Forms.Form3.SaveFileDialog1, file)
+                ClickWithFile(f.ПроектToolStripMenuItem, f.OpenFileDialog1, file)
+                Assert.Equal("Рога, Копыта", f.Text8.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub OpeningASecondProjectReplacesThePhrases()
+        Run(Sub()
+                Dim f = Forms.Form1
+                f.Show()
+                ClickWithFile(f.ПроектToolStripMenuItem, f.OpenFileDialog1, TempFile("{statey,{zagolovok,1,first,},}"))
+                ClickWithFile(f.ПроектToolStripMenuItem, f.OpenFileDialog1, TempFile("{statey,{zagolovok,1,second,},}"))
+                Assert.Equal("second", Items(Forms.Form2.ListBox1))
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub SaveProjectWritesWhatTheForm3BoxesHold()
         Run(Sub()
                 Dim f = Forms.Form1
@@ -68,6 +93,7 @@ Public Class Form1Tests
                 Answer()
                 f.ПроектToolStripMenuItem1.PerformClick()
                 Assert.Equal("old", IO.File.ReadAllText(file))
+                IO.File.Delete(file)
 
                 Forms.Form3.telephone.Text = "444"
                 Forms.Form3.zag.Text = "new,title"
@@ -143,6 +169,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub NextAtRandomGoesOnWithoutFullDescriptions()
+        Run(Sub()
+                Dim f = Forms.Form1
+                Fill(f.CatList, "c1", "c2")
+                f.RadioButton1.Checked = True
+                f.ToolStripButton4.PerformClick()
+                Assert.Equal(0, f.CatList.SelectedIndex)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub NextAtRandomKeepsALockedField()
         Run(Sub()
                 Dim f = Forms.Form1
@@ -196,6 +233,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub ChoosingACatalogSetsBackAndNext()
+        Run(Sub()
+                Dim f = Forms.Form1
+                Fill(f.CatList, "c1", "c2", "c3")
+                f.CatList.SelectedIndex = 2
+                Assert.False(f.ToolStripButton4.Enabled)
+                Assert.True(f.ToolStripButton3.Enabled)
+                f.ToolStripButton5.PerformClick()
+                Assert.True(f.ToolStripButton4.Enabled)
+                Assert.False(f.ToolStripButton3.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub PhraseButtonsStepEveryListAndStopAtItsEnds()
         Run(Sub()
                 Dim f = Forms.Form1
@@ -230,6 +281,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub SuccessOnTheLastCatalogRecordsItAndStays()
+        Run(Sub()
+                Dim f = Forms.Form1
+                Fill(f.CatList, "c1", "c2")
+                f.CatList.SelectedIndex = 1
+                f.ToolStripButton6.PerformClick()
+                Assert.Equal("c2", Items(f.ListBox12))
+                Assert.Equal(1, f.CatList.SelectedIndex)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub DeleteRemovesTheCatalogAndSelectsTheNext()
         Run(Sub()
                 Dim f = Forms.Form1
@@ -258,6 +321,23 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub DeleteAndBlacklistTakeTheLastCatalogAndBlacklistNeedsOne()
+        Run(Sub()
+                Dim f = Forms.Form1
+                Fill(f.CatList, "a", "b", "c")
+                f.ВЧёрныйСписокToolStripMenuItem.PerformClick()
+                Assert.Equal(0, f.Black.Items.Count)
+                f.CatList.SelectedIndex = 2
+                f.ВЧёрныйСписокToolStripMenuItem.PerformClick()
+                Assert.Equal("c", Items(f.Black))
+                Assert.Equal("Чёрный список [1]", f.TabPage8.Text)
+                f.CatList.SelectedIndex = 1
+                f.УдалитьToolStripMenuItem.PerformClick()
+                Assert.Equal("a", Items(f.CatList))
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub FilterRemovesEveryBlacklistedCatalog()
         Run(Sub()
                 Dim f = Forms.Form1
@@ -276,13 +356,26 @@ Public Class Form1Tests
                 Fill(f.ListBox12, "s1")
                 Fill(f.ListBox13, "u1", "u2")
                 Fill(f.Black, "b1")
-                Dim menus = {f.ВсюToolStripMenuItem, f.УспешныеToolStripMenuItem, f.НеДобавленныеToolStripMenuItem1, f.ЧёрныйСписокToolStripMenuItem1}
-                Dim lists = {f.CatList, f.ListBox12, f.ListBox13, f.Black}
-                For i = 0 To 3
+                Dim menus = {f.ВсюToolStripMenuItem, f.УспешныеToolStripMenuItem, f.НеДобавленныеToolStripMenuItem1, f.ЧёрныйСписокToolStripMenuItem1, f.БазуКаталоговToolStripMenuItem}
+                Dim lists = {f.CatList, f.ListBox12, f.ListBox13, f.Black, f.CatList}
+                For i = 0 To 4
                     Dim file = TempFile()
                     ClickWithFile(menus(i), f.SaveFileDialog1, file)
                     Assert.Equal(Items(lists(i)), String.Join("|", IO.File.ReadAllLines(file)))
                 Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub CancelledDialogsReadAndWriteNothing()
+        Run(Sub()
+                Dim f = Forms.Form1
+                Fill(f.CatList, "c1")
+                Dim file = TempFile("kept")
+                ClickWithFile(f.ВсюToolStripMenuItem, f.SaveFileDialog1, file, cancel:=True)
+                Assert.Equal("kept", IO.File.ReadAllText(file))
+                ClickWithFile(f.БазуКаталоговВTxtToolStripMenuItem, f.OpenFileDialog1, file, cancel:=True)
+                Assert.Equal(0, f.CatList.Items.Count)
             End Sub)
     End Sub
 
@@ -312,14 +405,27 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub SettingsMenuShowsTheSettingsTab()
+        Run(Sub()
+                Dim f = Forms.Form1
+                f.НастройкиToolStripMenuItem1.PerformClick()
+                Assert.Same(f.TabPage4, f.TabControl1.SelectedTab)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub TypingInAFieldRefreshesHtmlAndBB()
         Run(Sub()
                 Dim f = Forms.Form1
                 f.Show()
                 f.Text5.Focus()
-                f.Text5.Text = "<b>x</b>"
-                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                    Invoke(f.Text5, {New KeyPressEventArgs("x"c)})
+                ' Each key reaches the field as a WM_CHAR message, as from the keyboard.
+                Dim wndProc = GetType(TextBoxBase).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                For Each c As Char In "<b>x</b>"
+                    wndProc.Invoke(f.Text5, {Message.Create(f.Text5.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+                Next
+                Application.DoEvents()
+                Assert.Equal("<b>x</b>", f.Text5.Text)
                 Assert.Equal("<b>x</b>", f.html.Text)
                 Assert.Equal("[b]x[/b]", f.bb.Text)
                 Assert.True(f.Text5.Focused)

@@ -23,33 +23,37 @@ Module Ui
                                           End Try
                                       End Sub)
         t.SetApartmentState(Threading.ApartmentState.STA)
+        t.IsBackground = True
         t.Start()
         If Not t.Join(60000) Then Throw New TimeoutException("the job did not return")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>Closes the next modal window (a file dialog or a message box) once it shows, and
-    ''' again on each tick until it is gone.</summary>
-    Sub Answer()
+    ''' <summary>Closes the next modal window (a file dialog or a message box) once it shows, or
+    ''' with accept clicks its accept button, and again on each tick until it is gone.</summary>
+    Sub Answer(Optional ByVal accept As Boolean = False)
         Dim t As New Timer With {.Interval = 100}
-        Dim closed As Boolean = False
+        Dim modal As Form = Nothing
         AddHandler t.Tick, Sub()
-                               Dim modal = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                               If modal IsNot Nothing Then
-                                   modal.Close()
-                                   closed = True
-                               ElseIf closed Then
+                               If modal Is Nothing Then modal = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                               If modal Is Nothing Then Return
+                               If Not modal.Visible Then
                                    t.Stop()
+                               ElseIf accept Then
+                                   modal.AcceptButton.PerformClick()
+                               Else
+                                   modal.Close()
                                End If
                            End Sub
         t.Start()
     End Sub
 
-    ''' <summary>Clicks a menu item or button whose handler opens a file dialog on the given file.</summary>
-    Sub ClickWithFile(ByVal item As ToolStripItem, ByVal dialog As FileDialog, ByVal file As String)
+    ''' <summary>Clicks a menu item or button whose handler opens a file dialog, and picks the
+    ''' given file in it, or cancels the dialog with the file named in it.</summary>
+    Sub ClickWithFile(ByVal item As ToolStripItem, ByVal dialog As FileDialog, ByVal file As String, Optional ByVal cancel As Boolean = False)
         dialog.InitialDirectory = Folder
         dialog.FileName = file
-        Answer()
+        Answer(Not cancel)
         item.PerformClick()
     End Sub
 
@@ -67,9 +71,10 @@ Module Ui
     ''' listing a large folder (such as /tmp) can hang.</summary>
     ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "articler-tests-" & Process.GetCurrentProcess().Id)).FullName
 
+    ''' <summary>A new file holding the text, or with no text the name of a file not yet made.</summary>
     Function TempFile(Optional ByVal text As String = Nothing) As String
         Dim f As String = Path.Combine(Folder, Guid.NewGuid().ToString("N") & ".txt")
-        File.WriteAllText(f, If(text, ""))
+        If text IsNot Nothing Then File.WriteAllText(f, text)
         Return f
     End Function
 

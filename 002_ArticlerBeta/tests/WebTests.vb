@@ -32,6 +32,7 @@ Public Class WebTests
     Private Shared Function SubmitPage(ByVal listener As Net.HttpListener) As String
         Return Page("Форма", "<form action=""" & listener.Prefixes.First() & "add"" method=""post"">" &
                     "<input type=""text"" name=""email""><input name=""site_title""><input name=""captcha"" value=""7"">" &
+                    "<input type=""hidden"" name=""form_key"" value=""k1""><input type=""checkbox"" name=""agree_site_rules"" value=""yes"" checked>" &
                     "<textarea name=""full_description""></textarea><input type=""submit"" name=""go"" value=""Send""></form>")
     End Function
 
@@ -77,12 +78,12 @@ Public Class WebTests
                 WaitFor(Function() f.Text = "Articler Beta - [Форма]")
                 f.ToolStripButton1.PerformClick()
                 Dim inputs = f.wb.Document.GetElementsByTagName("input").Cast(Of HtmlElement).Select(Function(el) el.GetAttribute("value"))
-                Assert.Equal({"me@site.example", "Заголовок, с запятой", "7", "Send"}, inputs)
+                Assert.Equal({"me@site.example", "Заголовок, с запятой", "7", "k1", "yes", "Send"}, inputs)
                 f.ToolStripButton2.PerformClick()
                 WaitFor(Function() f.Text = "Articler Beta - [Принято]")
                 listener.Stop()
                 Assert.Equal("POST /add email=me%40site.example&site_title=" & Uri.EscapeDataString("Заголовок, с запятой") &
-                             "&captcha=7&full_description=" & Uri.EscapeDataString("<b>text</b>"), received.ToString())
+                             "&captcha=7&form_key=k1&agree_site_rules=yes&full_description=" & Uri.EscapeDataString("<b>text</b>"), received.ToString())
             End Sub, pages:=True)
     End Sub
 

@@ -90,6 +90,9 @@ Namespace Mono.WebKit
             ' before the program's and makes that document first.
             Dim owner As System.Windows.Forms.WebBrowser = TryCast(host, System.Windows.Forms.WebBrowser)
             If owner IsNot Nothing Then AddHandler owner.DocumentCompleted, AddressOf MakeDocument
+            ' The engine holds nothing to free, so the control needs no finalizer; its finalizer would
+            ' call Shutdown through the proxy while the program exits, when such calls no longer run.
+            If owner IsNot Nothing Then GC.SuppressFinalize(owner)
             Return True
         End Function
 
@@ -148,7 +151,11 @@ Namespace Mono.WebKit
                 text = "<html><head><title>Page not loaded</title></head><body>Could not load " &
                     WebUtility.HtmlEncode(url) & ": " & WebUtility.HtmlEncode(ex.Message) & "</body></html>"
             End Try
-            host.BeginInvoke(New Action(Sub() If load = loads Then Show(target, text)))
+            Try
+                host.BeginInvoke(New Action(Sub() If load = loads Then Show(target, text)))
+            Catch ex As InvalidOperationException
+                ' The control is gone, and the page with it.
+            End Try
         End Sub
 
         Private Sub Show(ByVal url As String, ByVal text As String)
