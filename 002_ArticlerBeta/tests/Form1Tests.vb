@@ -221,26 +221,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub StartGoesToTheFirstCatalog()
+    Sub StartGoesToTheFirstCatalogAndEachChoiceSetsBackAndNext()
         Run(Sub()
                 Dim f = Forms.Form1
                 Fill(f.CatList, "c1", "c2")
                 f.CatList.SelectedIndex = 1
-                f.ToolStripButton5.PerformClick()
-                Assert.Equal(0, f.CatList.SelectedIndex)
-                Assert.Equal("c1", f.ToolStripComboBox1.Text)
-            End Sub)
-    End Sub
-
-    <Fact>
-    Sub ChoosingACatalogSetsBackAndNext()
-        Run(Sub()
-                Dim f = Forms.Form1
-                Fill(f.CatList, "c1", "c2", "c3")
-                f.CatList.SelectedIndex = 2
                 Assert.False(f.ToolStripButton4.Enabled)
                 Assert.True(f.ToolStripButton3.Enabled)
                 f.ToolStripButton5.PerformClick()
+                Assert.Equal(0, f.CatList.SelectedIndex)
+                Assert.Equal("c1", f.ToolStripComboBox1.Text)
                 Assert.True(f.ToolStripButton4.Enabled)
                 Assert.False(f.ToolStripButton3.Enabled)
             End Sub)
