@@ -90,9 +90,6 @@ Namespace Mono.WebKit
             ' before the program's and makes that document first.
             Dim owner As System.Windows.Forms.WebBrowser = TryCast(host, System.Windows.Forms.WebBrowser)
             If owner IsNot Nothing Then AddHandler owner.DocumentCompleted, AddressOf MakeDocument
-            ' The engine holds nothing to free, so the control needs no finalizer; its finalizer would
-            ' call Shutdown through the proxy while the program exits, when such calls no longer run.
-            If owner IsNot Nothing Then GC.SuppressFinalize(owner)
             Return True
         End Function
 
