@@ -44,10 +44,10 @@ Partial Public Class Form1
         Dim i As Integer
         For Each tag As String In New String() {"input", "textarea"}
             For Each el As HtmlElement In wb.Document.GetElementsByTagName(tag)
-                Dim nm As String = LCase(el.GetAttribute("name"))
                 ' Only fields a user types into: hidden, checkbox, radio and button inputs keep
                 ' their values.
-                If Array.IndexOf(kinds, LCase(el.GetAttribute("type"))) = -1 Then nm = ""
+                If Array.IndexOf(kinds, LCase(el.GetAttribute("type"))) = -1 Then Continue For
+                Dim nm As String = LCase(el.GetAttribute("name"))
                 For i = 0 To words.Length - 1
                     If nm <> "" And InStr(nm, words(i)) <> 0 Then
                         el.SetAttribute("value", fields(i).Text)
