@@ -97,12 +97,17 @@ Partial Public Class Form1
             On Error Resume Next
             Form2.ListBox9.SelectedIndex += 1
         Next
-        ' Only zag, krop, pop and keywords go through the backtick-to-comma replacement; the other
-        ' five fields keep backticks.
+        ' All nine boxes go through the backtick-to-comma replacement, as the saves turn commas
+        ' into backticks in all nine.
         ReplaceAll(Form3.zag.Text, "`", ",")
         ReplaceAll(Form3.krop.Text, "`", ",")
         ReplaceAll(Form3.pop.Text, "`", ",")
         ReplaceAll(Form3.keywords.Text, "`", ",")
+        ReplaceAll(Form3.email.Text, "`", ",")
+        ReplaceAll(Form3.name.Text, "`", ",")
+        ReplaceAll(Form3.link.Text, "`", ",")
+        ReplaceAll(Form3.companys.Text, "`", ",")
+        ReplaceAll(Form3.telephone.Text, "`", ",")
 
         Form3.Show()
     End Sub
@@ -119,7 +124,7 @@ Partial Public Class Form1
 
         txt.Text = wb.Document.Body.InnerHtml
 
-        If CheckBox1.Checked = True Then
+        If CheckBox1.Checked = True And Keywordlist1.Items.Count > 0 Then
 
 
             Keywordlist1.SelectedIndex = 0
@@ -246,9 +251,8 @@ Partial Public Class Form1
         Text6.Text = Form2.ListBox7.Text
         Text8.Text = Form2.ListBox8.Text
         Text9.Text = Form2.ListBox9.Text
-        ' Text2 is passed twice and Text1 not at all, so the ListBox2 value keeps any backticks.
         ReplaceAll(Text3.Text, "`", ",")
-        ReplaceAll(Text2.Text, "`", ",")
+        ReplaceAll(Text1.Text, "`", ",")
         ReplaceAll(Text4.Text, "`", ",")
         ReplaceAll(Text5.Text, "`", ",")
         ReplaceAll(Text2.Text, "`", ",")
@@ -297,7 +301,7 @@ Partial Public Class Form1
         Text8.Text = Form2.ListBox8.Text
         Text9.Text = Form2.ListBox9.Text
         ReplaceAll(Text3.Text, "`", ",")
-        ReplaceAll(Text2.Text, "`", ",")
+        ReplaceAll(Text1.Text, "`", ",")
         ReplaceAll(Text4.Text, "`", ",")
         ReplaceAll(Text5.Text, "`", ",")
         ReplaceAll(Text2.Text, "`", ",")
@@ -400,16 +404,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub БазуКаталоговВTxtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles БазуКаталоговВTxtToolStripMenuItem.Click
-        ' Both lists are cleared before the dialog, so cancelling it still leaves them empty. A
-        ' cancel empties FileName, which makes FileOpen fail, and On Error GoTo 1 jumps past the
-        ' counter update.
-        CatList.Items.Clear()
-        ToolStripComboBox1.Items.Clear()
+        ' A cancel empties FileName, which makes FileOpen fail, and On Error GoTo 1 jumps past the
+        ' clearing of both lists and the counter update, so the lists stay as they were.
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim catfile As Integer
         catfile = FreeFile()
         On Error GoTo 1
         FileOpen(catfile, OpenFileDialog1.FileName, OpenMode.Input)
+        CatList.Items.Clear()
+        ToolStripComboBox1.Items.Clear()
         Dim catbd As String
         Do Until EOF(catfile)
             ' Input reads comma-delimited fields, so an unquoted line containing a comma becomes

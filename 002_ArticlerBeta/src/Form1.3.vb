@@ -13,7 +13,8 @@ Partial Public Class Form1
         CatList.SelectedIndex = 0
         Dim f1 As Integer = FreeFile()
         ' If the file cannot be opened, control jumps to the next list, so one failing file does
-        ' not stop the others from being saved.
+        ' not stop the others from being saved. On Error GoTo -1 there ends the error's handling,
+        ' so that the next handlers take effect.
         On Error GoTo 2
         ' OpenMode.Output replaces any existing file, so the saved list holds only the current
         ' items.
@@ -27,6 +28,7 @@ Partial Public Class Form1
         Next
         FileClose(f1)
 2:
+        On Error GoTo -1
         f1 = FreeFile()
         On Error GoTo 3
         FileOpen(f1, Application.StartupPath & "\baze\successfull.txt", OpenMode.Output)
@@ -37,6 +39,7 @@ Partial Public Class Form1
         Next
         FileClose(f1)
 3:
+        On Error GoTo -1
         f1 = FreeFile()
         On Error GoTo 4
         FileOpen(f1, Application.StartupPath & "\baze\unsuccessfull.txt", OpenMode.Output)
@@ -47,6 +50,7 @@ Partial Public Class Form1
         Next
         FileClose(f1)
 4:
+        On Error GoTo -1
         f1 = FreeFile()
         On Error GoTo 5
         FileOpen(f1, Application.StartupPath & "\baze\temp_cat.txt", OpenMode.Output)
@@ -64,6 +68,13 @@ Partial Public Class Form1
         Dim i1 As Integer
         Dim vrem1, vrem2, txt, adres, obcat, krop, polnop As String
         Dim obrabotka1 As String
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
+        Dim d As Integer
+        d = FreeFile()
+        ' Any read error, such as a malformed or truncated file, jumps to label 1. The lists
+        ' are cleared only once the file is open, and then keep only the items read so far.
+        On Error GoTo 1
+        FileOpen(d, OpenFileDialog1.FileName, OpenMode.Input)
         zagolovki.Items.Clear()
         emaili.Items.Clear()
         kr_op.Items.Clear()
@@ -73,13 +84,6 @@ Partial Public Class Form1
         linki.Items.Clear()
         compani.Items.Clear()
         telephoni.Items.Clear()
-        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
-        Dim d As Integer
-        d = FreeFile()
-        ' Any read error, such as a malformed or truncated file, jumps to label 1. The lists
-        ' cleared above keep only the items read so far.
-        On Error GoTo 1
-        FileOpen(d, OpenFileDialog1.FileName, OpenMode.Input)
         ' The first field is a format marker: "cat", "autocat" or "{statey". Any other value loads
         ' nothing.
         Input(d, txt)
@@ -259,7 +263,7 @@ Partial Public Class Form1
             ' Input splits fields at commas; these calls pass the backtick, Chr(96), and the
             ' comma, Chr(44).
             Call ReplaceAll(Text3.Text, Chr(96), Chr(44))
-            Call ReplaceAll(Text2.Text, Chr(96), Chr(44))
+            Call ReplaceAll(Text1.Text, Chr(96), Chr(44))
             Call ReplaceAll(Text4.Text, Chr(96), Chr(44))
 
             Call ReplaceAll(Text5.Text, Chr(96), Chr(44))
@@ -272,9 +276,10 @@ Partial Public Class Form1
 
 
         End If
-        FileClose(d)
 1:
-        ' Reached both after a normal load and from every error jump above.
+        ' Reached both after a normal load and from every error jump above, so the file is
+        ' closed either way.
+        FileClose(d)
         reload_text()
     End Sub
 

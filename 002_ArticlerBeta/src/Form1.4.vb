@@ -134,10 +134,10 @@ Partial Public Class Form1
         PrintLine(prj, "}")
         ' Closes the outer "{statey" block opened at the top.
         PrintLine(prj, "}")
-        FileClose(prj)
 1:
-        ' Reached after a normal save and after an open failure. Either way, every Form2 list is
-        ' put back on its first item.
+        ' Reached after a normal save and after an open or write failure. Either way, the file is
+        ' closed and every Form2 list is put back on its first item.
+        FileClose(prj)
         On Error Resume Next
         Form2.ListBox1.SelectedIndex = 0
         Form2.ListBox2.SelectedIndex = 0
@@ -190,8 +190,8 @@ Partial Public Class Form1
             On Error Resume Next
             CatList.SelectedIndex = CatList.SelectedIndex + 1
         Next i
-        FileClose(prj)
 1:
+        FileClose(prj)
     End Sub
     ''' <summary>
     ''' Same export as the directory list, for ListBox12.
@@ -210,8 +210,8 @@ Partial Public Class Form1
             On Error Resume Next
             ListBox12.SelectedIndex = ListBox12.SelectedIndex + 1
         Next i
-        FileClose(prj)
 1:
+        FileClose(prj)
     End Sub
     ''' <summary>
     ''' Same export as the directory list, for ListBox13.
@@ -230,8 +230,8 @@ Partial Public Class Form1
             On Error Resume Next
             ListBox13.SelectedIndex = ListBox13.SelectedIndex + 1
         Next i
-        FileClose(prj)
 1:
+        FileClose(prj)
     End Sub
 
     ''' <summary>
@@ -251,8 +251,8 @@ Partial Public Class Form1
             On Error Resume Next
             Black.SelectedIndex = Black.SelectedIndex + 1
         Next i
-        FileClose(prj)
 1:
+        FileClose(prj)
     End Sub
 
     Private Sub УдалитьToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles УдалитьToolStripMenuItem.Click
@@ -270,7 +270,8 @@ Partial Public Class Form1
     Private Sub ФильтроватьПоЧёрномуСпискуToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ФильтроватьПоЧёрномуСпискуToolStripMenuItem.Click
         Dim i, j As Integer
         ' Both selections must start at 0. The walk below compares the selected items, not
-        ' indexes.
+        ' indexes. On an empty list the assignment fails and is skipped.
+        On Error Resume Next
         CatList.SelectedIndex = 0
         Black.SelectedIndex = 0
 
@@ -282,8 +283,8 @@ Partial Public Class Form1
                     CatList.SelectedIndex = CatList.SelectedIndex - 1
                     Exit For
                 End If
-                ' From here on, stepping past the last blacklist item is ignored, and the
-                ' selection stays on the last item.
+                ' Stepping past the last blacklist item is ignored, and the selection stays on the
+                ' last item.
                 On Error Resume Next
                 Black.SelectedIndex = Black.SelectedIndex + 1
             Next j

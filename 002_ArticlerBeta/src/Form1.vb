@@ -42,7 +42,7 @@ Partial Public Class Form1
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
         ' The page body is copied into txt, edited there as text and written back to the document
-        ' at the end.
+        ' at the end, followed by the tags collected in fulltext.
         txt.Text = wb.Document.Body.InnerHtml
         Dim S As String
         Dim I11, I2, I4 As Integer
@@ -59,8 +59,8 @@ Partial Public Class Form1
             If I11 <> 0 Then
                 txt.Focus()
                 ' InStr positions are 1-based, while SelectionStart is 0-based.
-                txt.SelectionStart = I11
-                txt.SelectionLength = I11 + 150
+                txt.SelectionStart = I11 - 1
+                txt.SelectionLength = 150
                 fulltext.Text = fulltext.Text & txt.SelectedText
                 txt.SelectedText = ""
                 I2 = I2 + 386
@@ -77,7 +77,7 @@ Partial Public Class Form1
             End If
         Next
 
-        wb.Document.Body.InnerHtml = fulltext.Text
+        wb.Document.Body.InnerHtml = txt.Text & fulltext.Text
     End Sub
 
     ''' <summary>
@@ -214,7 +214,7 @@ Partial Public Class Form1
             C = ","
             ReplaceAll(A, B, C)
             ContSub.Text = A
-            ContSub = Text2
+            ContSub = Text1
             C = ContSub.Text
             B = "`"
             A = ","
@@ -307,7 +307,7 @@ Partial Public Class Form1
                 A = ","
                 ReplaceAll(C, B, A)
                 ContSub.Text = C
-                ContSub = Text2
+                ContSub = Text1
                 C = ContSub.Text
                 B = "`"
                 A = ","
@@ -475,7 +475,7 @@ Partial Public Class Form1
                 C = ","
                 ReplaceAll(A, B, C)
                 ContSub.Text = A
-                ContSub = Text2
+                ContSub = Text1
                 C = ContSub.Text
                 B = "`"
                 A = ","
@@ -587,13 +587,13 @@ Partial Public Class Form1
         Dim F As Integer
         Dim B, C, D As String
 
-        For F = 1 To keywordlist.Items.Count - 1
+        For F = 1 To keywordlist.Items.Count
             D = keywordlist.Text
             A = InStr(FOnd, txt.Text, D, CompareMethod.Binary)
             If A <> 0 Then
-                txt.SelectionStart = A
+                txt.SelectionStart = A - 1
                 txt.SelectionLength = Len(txt.Text)
-                C = txt.SelectedText
+                C = Mid(txt.SelectedText, Len(D) + 1)
                 txt.SelectedText = ""
                 txt.SelectedText = txt.SelectedText & "<span style='background-color: #FFFF00'>" + keywordlist.Text + "</span>" + C
                 ' Moves the next search start past this hit and the tags just inserted. Each later

@@ -562,7 +562,7 @@ Partial Class Form3
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
-        Me.OpenFileDialog1.Filter = "*.txt|"
+        Me.OpenFileDialog1.Filter = "*.txt|*.txt"
         '
         'Form3
         '

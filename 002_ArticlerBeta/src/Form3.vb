@@ -156,6 +156,8 @@ Public Class Form3
             MsgBox(ToolStripStatusLabel4.Text, MsgBoxStyle.Critical, "Articler")
             Exit Sub
         Else
+            ' A cancel leaves the boxes and Form2's lists as they are.
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ToolStripStatusLabel4.Visible = True
 
             ' Commas become backticks so that a line read back with Input, which splits fields at
@@ -182,7 +184,6 @@ Public Class Form3
             Form2.ListBox7.SelectedIndex = 0
             Form2.ListBox8.SelectedIndex = 0
             Form2.ListBox9.SelectedIndex = 0
-            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
 
 
             Dim FF As Integer
@@ -277,10 +278,12 @@ Public Class Form3
             Next
             PrintLine(FF, "}")
             PrintLine(FF, "}")
-            FileClose(FF)
 99:
-            ' Runs both after a write and after a failed open. Clearing the boxes first means
-            ' Form2's lists are rebuilt empty.
+            ' Runs both after a write and after a failed open or write; the file is closed either
+            ' way. Clearing the boxes first means Form2's lists are rebuilt empty. On Error GoTo -1
+            ' ends an error's handling, so that Resume Next below covers the empty lists.
+            FileClose(FF)
+            On Error GoTo -1
             ToolStripButton1_Click(sender, e)
             ToolStripButton2_Click(sender, e)
             On Error Resume Next

@@ -61,7 +61,8 @@ Friend Class frmHtmlToBB
 		InStrLoc1 = InStr(1, Text5.Text, "<a href")
 		'UPGRADE_WARNING: Couldn't resolve default property of object InStr(). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 		On Error Resume Next
-		InStrLoc2 = InStr(1, Text5.Text, "</a>")
+		' Searched from InStrLoc1, so that the closing tag is the one after the opening tag.
+		InStrLoc2 = InStr(InStrLoc1, Text5.Text, "</a>")
 		If InStrLoc1 = 0 Or InStrLoc2 = 0 Then Exit Sub
 		If InStrLoc1 <> "" And InStrLoc2 <> "" Then
 			'UPGRADE_ISSUE: Control Text5 does not support an Undo method. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="3C47BA34-AA85-476B-BEFB-038334CA5501"'
@@ -70,7 +71,7 @@ Friend Class frmHtmlToBB
 			Text5.SelectionStart = InStrLoc1 - 1
 			'UPGRADE_WARNING: Couldn't resolve default property of object Format1. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			Text5.SelectionLength = Len(Format1)
-			' "[url" is 3 characters shorter than "<a href". When <a href comes before </a>, the
+			' "[url" is 3 characters shorter than "<a href". As </a> comes after <a href, the
 			' closing tag moves 3 places left.
 			Text5.SelectedText = "[url"
 			'UPGRADE_WARNING: Couldn't resolve default property of object InStrLoc2. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
@@ -173,7 +174,7 @@ Friend Class frmHtmlToBB
 	
 	''' <summary>
 	''' Replaces everything from the first "&lt;img" through the end of the first "src=" with
-	''' "[img=". This relies on that src= following that &lt;img.
+	''' "[img=".
 	''' </summary>
 	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
 		Dim Format1, Format2 As Object
@@ -186,8 +187,8 @@ Friend Class frmHtmlToBB
 		InStrLoc1 = InStr(1, Text5.Text, "<img")
 		'UPGRADE_WARNING: Couldn't resolve default property of object InStr(). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 		On Error Resume Next
-		' Searched from the start of the text, not from InStrLoc1.
-		InStrLoc2 = InStr(1, Text5.Text, "src=")
+		' Searched from InStrLoc1, so that src= is the image's own.
+		InStrLoc2 = InStr(InStrLoc1, Text5.Text, "src=")
 		If InStrLoc1 = 0 Or InStrLoc2 = 0 Then Exit Sub
 		If InStrLoc1 <> "" And InStrLoc2 <> "" Then
 			'UPGRADE_WARNING: Couldn't resolve default property of object EndPos. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'

@@ -46,14 +46,14 @@ Public Class Form1Tests
                 Assert.Equal("rubric|short|full|http://x/", String.Join("|", Items(f.a1), Items(f.a2), Items(f.a3), Items(f.a4)))
                 Assert.Equal("http://c1/|http://c2/|http://x/", Items(f.CatList))
 
-                Dim file = TempFile(String.Join(vbCrLf, "{statey", "{zagolovok", "2", "T`1", "T2", "}", "{email", "1", "e@x", "}", "{kr_op", "1", "k`1", "}",
+                Dim file = TempFile(String.Join(vbCrLf, "{statey", "{zagolovok", "2", "T`1", "T2", "}", "{email", "1", "e`x", "}", "{kr_op", "1", "k`1", "}",
                                                 "{poln_op", "1", "{stat0", "full`text", "}", "}", "{keywords", "1", "kw", "}", "{name", "1", "n", "}",
                                                 "{links", "1", "l", "}", "{company", "1", "co", "}", "{telephone", "1", "t", "}", "}"))
                 ClickWithFile(f.ПроектToolStripMenuItem, f.OpenFileDialog1, file)
                 Assert.Equal("T`1|T2", Items(f.zagolovki))
                 Assert.Equal("T`1|T2", Items(Forms.Form2.ListBox1))
                 Assert.Equal(" full`text", Items(Forms.Form2.ListBox4))
-                Assert.Equal("T,1|e@x|k,1| full,text|kw|n|l|co|t", Fields())
+                Assert.Equal("T,1|e,x|k,1| full,text|kw|n|l|co|t", Fields())
                 Assert.Equal("Управление текстами - [" & file & "]", f.Text)
             End Sub)
     End Sub
@@ -112,7 +112,7 @@ Public Class Form1Tests
                 Dim f3 = Forms.Form3
                 Assert.True(f3.Visible)
                 Assert.Equal("L1a,x" & vbCrLf & "L1b", f3.zag.Text)
-                Assert.Equal("L2a`x" & vbCrLf & "L2b", f3.email.Text)
+                Assert.Equal("L2a,x" & vbCrLf & "L2b", f3.email.Text)
                 Assert.Equal("L4a,x" & vbCrLf & "L4b", f3.pop.Text)
             End Sub)
     End Sub
@@ -126,7 +126,7 @@ Public Class Form1Tests
                 f.ToolStripButton4.PerformClick()
                 Assert.Equal(0, f.CatList.SelectedIndex)
                 Assert.Equal("c1", f.ToolStripComboBox1.Text)
-                Assert.Equal("L1a,x|L2a`x|L3a,x|L4a,x|L5a,x|L6a,x|L7a,x|L8a,x|L9a,x", Fields())
+                Assert.Equal("L1a,x|L2a,x|L3a,x|L4a,x|L5a,x|L6a,x|L7a,x|L8a,x|L9a,x", Fields())
                 f.ToolStripButton4.PerformClick()
                 f.ToolStripButton4.PerformClick()
                 Assert.Equal("L1b|L2b|L3b|L4b|L5b|L6b|L7b|L8b|L9b", Fields())
@@ -157,9 +157,11 @@ Public Class Form1Tests
         Run(Sub()
                 Dim f = Forms.Form1
                 FillPhrases()
+                Fill(Forms.Form2.ListBox2, "L2a`x")
                 Fill(f.CatList, "c1", "c2")
                 f.RadioButton1.Checked = True
                 f.ToolStripButton4.PerformClick()
+                Assert.DoesNotContain("`", Fields())
                 Dim values = Fields().Split("|"c)
                 For i = 0 To 8
                     Assert.StartsWith("L" & i + 1, values(i))
@@ -203,6 +205,7 @@ Public Class Form1Tests
         Run(Sub()
                 Dim f = Forms.Form1
                 FillPhrases()
+                Fill(Forms.Form2.ListBox2, "L2a`x")
                 Fill(f.CatList, "c1", "c2", "c3")
                 f.CatList.SelectedIndex = 2
                 f.ToolStripButton3.PerformClick()
@@ -213,6 +216,7 @@ Public Class Form1Tests
                 Assert.Equal(0, f.CatList.SelectedIndex)
                 Assert.False(f.ToolStripButton3.Enabled)
                 Assert.StartsWith("L1", f.Text3.Text)
+                Assert.Equal("L2a,x", f.Text1.Text)
                 f.ToolStripButton3.Enabled = True
                 f.ToolStripButton3.PerformClick()
                 Assert.Equal(0, f.CatList.SelectedIndex)
@@ -244,13 +248,14 @@ Public Class Form1Tests
                 FillPhrases()
                 Forms.Form2.ListBox1.Items.Add("L1c")
                 f.Button10.PerformClick()
+                Assert.Equal("L2a,x", f.Text1.Text)
                 f.Button10.PerformClick()
                 f.Button10.PerformClick()
                 Assert.Equal("L1c", f.Text3.Text)
                 Assert.Equal("L2b", f.Text1.Text)
                 f.Button9.PerformClick()
                 f.Button9.PerformClick()
-                Assert.Equal("L1a,x|L2a`x|L3a,x|L4a,x|L5a,x|L6a,x|L7a,x|L8a,x|L9a,x", Fields())
+                Assert.Equal("L1a,x|L2a,x|L3a,x|L4a,x|L5a,x|L6a,x|L7a,x|L8a,x|L9a,x", Fields())
             End Sub)
     End Sub
 
@@ -332,6 +337,8 @@ Public Class Form1Tests
         Run(Sub()
                 Dim f = Forms.Form1
                 Fill(f.CatList, "a", "b", "c", "d", "e")
+                f.ФильтроватьПоЧёрномуСпискуToolStripMenuItem.PerformClick()
+                Assert.Equal("a|b|c|d|e", Items(f.CatList))
                 Fill(f.Black, "b", "c", "e")
                 f.ФильтроватьПоЧёрномуСпискуToolStripMenuItem.PerformClick()
                 Assert.Equal("a|d", Items(f.CatList))
@@ -360,12 +367,16 @@ Public Class Form1Tests
     Sub CancelledDialogsReadAndWriteNothing()
         Run(Sub()
                 Dim f = Forms.Form1
+                f.Show()
                 Fill(f.CatList, "c1")
                 Dim file = TempFile("kept")
                 ClickWithFile(f.ВсюToolStripMenuItem, f.SaveFileDialog1, file, cancel:=True)
                 Assert.Equal("kept", IO.File.ReadAllText(file))
                 ClickWithFile(f.БазуКаталоговВTxtToolStripMenuItem, f.OpenFileDialog1, file, cancel:=True)
-                Assert.Equal(0, f.CatList.Items.Count)
+                Assert.Equal("c1", Items(f.CatList))
+                Fill(f.zagolovki, "z")
+                ClickWithFile(f.ПроектToolStripMenuItem, f.OpenFileDialog1, file, cancel:=True)
+                Assert.Equal("z", Items(f.zagolovki))
             End Sub)
     End Sub
 

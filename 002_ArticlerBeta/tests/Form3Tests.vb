@@ -33,6 +33,9 @@ Public Class Form3Tests
                 Dim file = TempFile()
                 f.zag.Text = "a,b" & vbCrLf & "c"
                 f.pop.Text = "p1,x" & vbCrLf & "p2"
+                ClickWithFile(f.ToolStripButton3, f.SaveFileDialog1, file, cancel:=True)
+                Assert.Equal("a,b" & vbCrLf & "c", f.zag.Text)
+                Assert.False(IO.File.Exists(file))
                 ClickWithFile(f.ToolStripButton3, f.SaveFileDialog1, file)
                 ' Counts are written as VB prints numbers, with a space on each side.
                 Assert.Equal({"{statey", "{zagolovok", " 2 ", "a`b", "c", "}", "{email", " 1 ", "123", "}", "{kr_op", " 1 ", "222", "}",
@@ -74,9 +77,9 @@ Public Class Form3Tests
     <Fact>
     Sub HtmlToBBConvertsTheFullDescriptionIntoBB()
         Run(Sub()
-                Forms.Form1.Text5.Text = "<b>B</b> <i>I</i> <u>U</u> <a href=x>L</a> <img src=p.png> <p>"
+                Forms.Form1.Text5.Text = "<script src=s.js></script></a> <b>B</b> <i>I</i> <u>U</u> <a href=x>L</a> <img src=p.png> <p>"
                 Forms.frmHtmlToBB.Show()
-                Assert.Equal("[b]B[/b] [i]I[/i] [u]U[/u] [url=x]L[/url] [img=p.png] [p]", Forms.Form1.bb.Text)
+                Assert.Equal("[script src=s.js][/script][/a] [b]B[/b] [i]I[/i] [u]U[/u] [url=x]L[/url] [img=p.png] [p]", Forms.Form1.bb.Text)
             End Sub)
     End Sub
 End Class

@@ -31,7 +31,7 @@ Module Ui
 
     ''' <summary>Closes the next modal window (a file dialog or a message box) once it shows, or
     ''' with accept clicks its accept button, and again on each tick until it is gone.</summary>
-    Sub Answer(Optional ByVal accept As Boolean = False)
+    Function Answer(Optional ByVal accept As Boolean = False) As Timer
         Dim t As New Timer With {.Interval = 100}
         Dim modal As Form = Nothing
         AddHandler t.Tick, Sub()
@@ -46,15 +46,17 @@ Module Ui
                                End If
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     ''' <summary>Clicks a menu item or button whose handler opens a file dialog, and picks the
     ''' given file in it, or cancels the dialog with the file named in it.</summary>
     Sub ClickWithFile(ByVal item As ToolStripItem, ByVal dialog As FileDialog, ByVal file As String, Optional ByVal cancel As Boolean = False)
         dialog.InitialDirectory = Folder
         dialog.FileName = file
-        Answer(Not cancel)
+        Dim t = Answer(Not cancel)
         item.PerformClick()
+        t.Stop()
     End Sub
 
     ''' <summary>Lets the window handle its messages until the condition holds (a page load).</summary>
