@@ -65,10 +65,9 @@ Partial Public Class Form1
                 txt.SelectedText = ""
                 I2 = I2 + 386
                 S = ">"
-                ' If no ">" is found, TempI is 0 and the selection then spans the whole of
+                ' If no ">" is found, InStr gives 0 and the selection then spans the whole of
                 ' fulltext.
-                Dim TempI As Integer = InStr(I11 + I2, fulltext.Text, S, CompareMethod.Binary)
-                fulltext.SelectionStart = TempI
+                fulltext.SelectionStart = InStr(I11 + I2, fulltext.Text, S, CompareMethod.Binary)
                 fulltext.SelectionLength = Len(fulltext.Text)
                 TEXT2 = fulltext.SelectedText
                 fulltext.SelectedText = ""
@@ -103,10 +102,6 @@ Partial Public Class Form1
         ' load state.
         wb.Navigate(CatList.Text)
         Me.ToolStripComboBox1.Text = CatList.Text
-        Dim ContSub As TextBox
-        Dim A As String
-        Dim B As String
-        Dim C As String
 
         If RadioButton1.Checked = True Then
             ' A red lock button keeps its field. The labels 10, 20, 1 and 30 skip re-picking that
@@ -206,69 +201,15 @@ Partial Public Class Form1
             Text6.Text = Form2.ListBox7.Text
             Text8.Text = Form2.ListBox8.Text
             Text9.Text = Form2.ListBox9.Text
-            ' The field text goes into ReplaceAll as the first argument and is read back from it.
-            ' Here that variable is A; in the blocks below it is C, because A and C swap roles.
-            ContSub = Text3
-            A = ContSub.Text
-            B = "`"
-            C = ","
-            ReplaceAll(A, B, C)
-            ContSub.Text = A
-            ContSub = Text1
-            C = ContSub.Text
-            B = "`"
-            A = ","
-            ReplaceAll(C, B, A)
-            ContSub.Text = C
-
-            ContSub = Text4
-            C = ContSub.Text
-            B = "`"
-            A = ","
-            ReplaceAll(C, B, A)
-            ContSub.Text = C
-
-            ContSub = Text5
-            C = ContSub.Text
-            B = "`"
-            A = ","
-            ReplaceAll(C, B, A)
-            ContSub.Text = C
-
-            ContSub = Text2
-            C = ContSub.Text
-            B = "`"
-            A = ","
-            ReplaceAll(C, B, A)
-            ContSub.Text = C
-
-            ContSub = Text7
-            C = ContSub.Text
-            B = "`"
-            A = ","
-            ReplaceAll(C, B, A)
-            ContSub.Text = C
-
-            ContSub = Text6
-            C = ContSub.Text
-            B = "`"
-            A = ","
-            ReplaceAll(C, B, A)
-            ContSub.Text = C
-
-            ContSub = Text8
-            C = ContSub.Text
-            B = "`"
-            A = ","
-            ReplaceAll(C, B, A)
-            ContSub.Text = C
-
-            ContSub = Text9
-            C = ContSub.Text
-            B = "`"
-            A = ","
-            ReplaceAll(C, B, A)
-            ContSub.Text = C
+            ReplaceAll(Text3.Text, "`", ",")
+            ReplaceAll(Text1.Text, "`", ",")
+            ReplaceAll(Text4.Text, "`", ",")
+            ReplaceAll(Text5.Text, "`", ",")
+            ReplaceAll(Text2.Text, "`", ",")
+            ReplaceAll(Text7.Text, "`", ",")
+            ReplaceAll(Text6.Text, "`", ",")
+            ReplaceAll(Text8.Text, "`", ",")
+            ReplaceAll(Text9.Text, "`", ",")
 
         End If
         If RadioButton2.Checked = True Then
@@ -276,8 +217,8 @@ Partial Public Class Form1
             ' it must hold a number. With NumericUpDown1 at 3 the counter goes 1, 2, 3, then
             ' resets to 0 and the lists advance, so every third page gets new phrases. At 0 the
             ' lists advance on every step.
-            If Label30.Text < Convert.ToDouble(NumericUpDown1.Value) Then Label30.Text += 1
-            If Label30.Text = Convert.ToDouble(NumericUpDown1.Value) Then
+            If Label30.Text < NumericUpDown1.Value Then Label30.Text += 1
+            If Label30.Text = NumericUpDown1.Value Then
                 Label30.Text = 0
                 ' Each list stops at its last item and does not wrap, so later pages reuse that
                 ' item.
@@ -301,60 +242,15 @@ Partial Public Class Form1
                 Text6.Text = Form2.ListBox7.Text
                 Text8.Text = Form2.ListBox8.Text
                 Text9.Text = Form2.ListBox9.Text
-                ContSub = Text3
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-                ContSub = Text1
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-                ContSub = Text4
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-                ContSub = Text5
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-                ContSub = Text2
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-                ContSub = Text7
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-                ContSub = Text6
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-                ContSub = Text8
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-                ContSub = Text9
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
+                ReplaceAll(Text3.Text, "`", ",")
+                ReplaceAll(Text1.Text, "`", ",")
+                ReplaceAll(Text4.Text, "`", ",")
+                ReplaceAll(Text5.Text, "`", ",")
+                ReplaceAll(Text2.Text, "`", ",")
+                ReplaceAll(Text7.Text, "`", ",")
+                ReplaceAll(Text6.Text, "`", ",")
+                ReplaceAll(Text8.Text, "`", ",")
+                ReplaceAll(Text9.Text, "`", ",")
 
             End If
         End If
@@ -465,71 +361,15 @@ Partial Public Class Form1
                 Text8.Text = Form2.ListBox8.Text
                 Text9.Text = Form2.ListBox9.Text
 
-                Dim ContSub As TextBox
-                Dim A As String
-                Dim B As String
-                Dim C As String
-                ContSub = Text3
-                A = ContSub.Text
-                B = "`"
-                C = ","
-                ReplaceAll(A, B, C)
-                ContSub.Text = A
-                ContSub = Text1
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-
-                ContSub = Text4
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-
-                ContSub = Text5
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-
-                ContSub = Text2
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-
-                ContSub = Text7
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-
-                ContSub = Text6
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-
-                ContSub = Text8
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
-
-                ContSub = Text9
-                C = ContSub.Text
-                B = "`"
-                A = ","
-                ReplaceAll(C, B, A)
-                ContSub.Text = C
+                ReplaceAll(Text3.Text, "`", ",")
+                ReplaceAll(Text1.Text, "`", ",")
+                ReplaceAll(Text4.Text, "`", ",")
+                ReplaceAll(Text5.Text, "`", ",")
+                ReplaceAll(Text2.Text, "`", ",")
+                ReplaceAll(Text7.Text, "`", ",")
+                ReplaceAll(Text6.Text, "`", ",")
+                ReplaceAll(Text8.Text, "`", ",")
+                ReplaceAll(Text9.Text, "`", ",")
 
             End If
         End If
