@@ -146,12 +146,12 @@ Partial Public Class Form1
                     ' CatList.Text is read before the removal below, so the blacklist records the
                     ' site that was just loaded.
                     Black.Items.Add(CatList.Text)
-                    GoTo ёпт
+                    GoTo ВЧёрныйСписок
                 End If
             Next
         End If
-        ' The auto-submit steps run only when no keyword matched; a match jumps to ёпт and skips
-        ' them.
+        ' The auto-submit steps run only when no keyword matched; a match jumps to ВЧёрныйСписок
+        ' and skips them.
         If RadioButton3.Checked = True And RadioButton5.Checked = True Then
             ToolStripButton1_Click(sender, e)
         End If
@@ -160,7 +160,7 @@ Partial Public Class Form1
             ToolStripButton2_Click(sender, e)
         End If
         Exit Sub
-ёпт:
+ВЧёрныйСписок:
         ' Reselecting the same index after RemoveAt moves to the following catalog and fires
         ' CatList_SelectedIndexChanged, which loads it. When the removed item was last, r equals
         ' Count. The assignment then throws, and the Resume Next set in the loop swallows it.
