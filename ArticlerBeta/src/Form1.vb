@@ -111,7 +111,7 @@ Partial Public Class Form1
             If Button5.BackColor = Color.Red Then GoTo 10
             On Error Resume Next
             ' Reseeds from the previous pick. I11 is 0 on the first call.
-            Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+            Randomize(I11) ' меняем инициализацию генератора СЛЧ
             On Error Resume Next
             ' Rnd returns a value in [0, 1), so the index runs from 0 to Count - 1. With 5 items,
             ' Rnd 0.83 gives Int(4.15) = 4. An empty list gives 0, which SelectedIndex rejects,
@@ -123,7 +123,7 @@ Partial Public Class Form1
 10:
             If Button11.BackColor = Color.Red Then GoTo 20
             On Error Resume Next
-            Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+            Randomize(I11) ' меняем инициализацию генератора СЛЧ
             On Error Resume Next
             I11 = Int(Rnd() * Form2.ListBox2.Items.Count)
             On Error Resume Next
@@ -131,7 +131,7 @@ Partial Public Class Form1
 20:
             If Button12.BackColor = Color.Red Then GoTo 1
             On Error Resume Next
-            Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+            Randomize(I11) ' меняем инициализацию генератора СЛЧ
             On Error Resume Next
             I11 = Int(Rnd() * Form2.ListBox3.Items.Count)
 
@@ -141,7 +141,7 @@ Partial Public Class Form1
 1:
             If Button13.BackColor = Color.Red Then GoTo 30
             On Error Resume Next
-            Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+            Randomize(I11) ' меняем инициализацию генератора СЛЧ
             On Error Resume Next
             I11 = Int(Rnd() * Form2.ListBox4.Items.Count)
 
@@ -153,28 +153,28 @@ Partial Public Class Form1
             End If
 30:
             On Error Resume Next
-            Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+            Randomize(I11) ' меняем инициализацию генератора СЛЧ
             On Error Resume Next
             I11 = Int(Rnd() * Form2.ListBox5.Items.Count)
 
             On Error Resume Next
             Form2.ListBox5.SelectedIndex = I11
             On Error Resume Next
-            Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+            Randomize(I11) ' меняем инициализацию генератора СЛЧ
             On Error Resume Next
             I11 = Int(Rnd() * Form2.ListBox6.Items.Count)
             On Error Resume Next
             Form2.ListBox6.SelectedIndex = I11
 
             On Error Resume Next
-            Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+            Randomize(I11) ' меняем инициализацию генератора СЛЧ
             On Error Resume Next
             I11 = Int(Rnd() * Form2.ListBox7.Items.Count)
             On Error Resume Next
             Form2.ListBox7.SelectedIndex = I11
 
             On Error Resume Next
-            Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+            Randomize(I11) ' меняем инициализацию генератора СЛЧ
             On Error Resume Next
             I11 = Int(Rnd() * Form2.ListBox8.Items.Count)
 
@@ -182,7 +182,7 @@ Partial Public Class Form1
             On Error Resume Next
             Form2.ListBox8.SelectedIndex = I11
             On Error Resume Next
-            Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+            Randomize(I11) ' меняем инициализацию генератора СЛЧ
             On Error Resume Next
             I11 = Int(Rnd() * Form2.ListBox9.Items.Count)
             On Error Resume Next
@@ -286,21 +286,21 @@ Partial Public Class Form1
             ' Random mode on the way back ignores the lock buttons and re-picks all nine lists.
             If RadioButton1.Checked = True Then
                 On Error Resume Next
-                Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+                Randomize(I11) ' меняем инициализацию генератора СЛЧ
                 On Error Resume Next
                 I11 = Int(Rnd() * Form2.ListBox1.Items.Count)
 
                 On Error Resume Next
                 Form2.ListBox1.SelectedIndex = I11
                 On Error Resume Next
-                Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+                Randomize(I11) ' меняем инициализацию генератора СЛЧ
                 On Error Resume Next
                 I11 = Int(Rnd() * Form2.ListBox2.Items.Count)
                 On Error Resume Next
                 Form2.ListBox2.SelectedIndex = I11
 
                 On Error Resume Next
-                Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+                Randomize(I11) ' меняем инициализацию генератора СЛЧ
                 On Error Resume Next
                 I11 = Int(Rnd() * Form2.ListBox3.Items.Count)
 
@@ -308,35 +308,35 @@ Partial Public Class Form1
                 On Error Resume Next
                 Form2.ListBox3.SelectedIndex = I11
                 On Error Resume Next
-                Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+                Randomize(I11) ' меняем инициализацию генератора СЛЧ
                 On Error Resume Next
                 I11 = Int(Rnd() * Form2.ListBox4.Items.Count)
 
                 On Error Resume Next
                 Form2.ListBox4.SelectedIndex = I11
                 On Error Resume Next
-                Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+                Randomize(I11) ' меняем инициализацию генератора СЛЧ
                 On Error Resume Next
                 I11 = Int(Rnd() * Form2.ListBox5.Items.Count)
 
                 On Error Resume Next
                 Form2.ListBox5.SelectedIndex = I11
                 On Error Resume Next
-                Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+                Randomize(I11) ' меняем инициализацию генератора СЛЧ
                 On Error Resume Next
                 I11 = Int(Rnd() * Form2.ListBox6.Items.Count)
                 On Error Resume Next
                 Form2.ListBox6.SelectedIndex = I11
 
                 On Error Resume Next
-                Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+                Randomize(I11) ' меняем инициализацию генератора СЛЧ
                 On Error Resume Next
                 I11 = Int(Rnd() * Form2.ListBox7.Items.Count)
                 On Error Resume Next
                 Form2.ListBox7.SelectedIndex = I11
 
                 On Error Resume Next
-                Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+                Randomize(I11) ' меняем инициализацию генератора СЛЧ
                 On Error Resume Next
                 I11 = Int(Rnd() * Form2.ListBox8.Items.Count)
 
@@ -344,7 +344,7 @@ Partial Public Class Form1
                 On Error Resume Next
                 Form2.ListBox8.SelectedIndex = I11
                 On Error Resume Next
-                Randomize(I11) ' ìåíÿåì èíèöèàëèçàöèþ ãåíåðàòîðà ÑË×
+                Randomize(I11) ' меняем инициализацию генератора СЛЧ
                 On Error Resume Next
                 I11 = Int(Rnd() * Form2.ListBox9.Items.Count)
                 On Error Resume Next
